@@ -530,4 +530,449 @@ Partial Public Class DataAccess
         Me.InvokeAsync("SerialNumberManualIncrement", New Object() {inCncName}, Me.SerialNumberManualIncrementOperationCompleted, userState)
     End Sub
     
+    Private Sub OnSerialNumberManualIncrementOperationCompleted(ByVal arg As Object)
+        If (Not (Me.SerialNumberManualIncrementCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent SerialNumberManualIncrementCompleted(Me, New SerialNumberManualIncrementCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetSerialNumber", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function GetSerialNumber(ByVal inCncName As String) As Long
+        Dim results() As Object = Me.Invoke("GetSerialNumber", New Object() {inCncName})
+        Return CType(results(0),Long)
+    End Function
+    
+    '''<remarks/>
+    Public Overloads Sub GetSerialNumberAsync(ByVal inCncName As String)
+        Me.GetSerialNumberAsync(inCncName, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub GetSerialNumberAsync(ByVal inCncName As String, ByVal userState As Object)
+        If (Me.GetSerialNumberOperationCompleted Is Nothing) Then
+            Me.GetSerialNumberOperationCompleted = AddressOf Me.OnGetSerialNumberOperationCompleted
+        End If
+        Me.InvokeAsync("GetSerialNumber", New Object() {inCncName}, Me.GetSerialNumberOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnGetSerialNumberOperationCompleted(ByVal arg As Object)
+        If (Not (Me.GetSerialNumberCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent GetSerialNumberCompleted(Me, New GetSerialNumberCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CycleBreak", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub CycleBreak(ByVal inCncName As String)
+        Me.Invoke("CycleBreak", New Object() {inCncName})
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub CycleBreakAsync(ByVal inCncName As String)
+        Me.CycleBreakAsync(inCncName, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub CycleBreakAsync(ByVal inCncName As String, ByVal userState As Object)
+        If (Me.CycleBreakOperationCompleted Is Nothing) Then
+            Me.CycleBreakOperationCompleted = AddressOf Me.OnCycleBreakOperationCompleted
+        End If
+        Me.InvokeAsync("CycleBreak", New Object() {inCncName}, Me.CycleBreakOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnCycleBreakOperationCompleted(ByVal arg As Object)
+        If (Not (Me.CycleBreakCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent CycleBreakCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/IdleBreak", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub IdleBreak(ByVal inCncName As String)
+        Me.Invoke("IdleBreak", New Object() {inCncName})
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub IdleBreakAsync(ByVal inCncName As String)
+        Me.IdleBreakAsync(inCncName, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub IdleBreakAsync(ByVal inCncName As String, ByVal userState As Object)
+        If (Me.IdleBreakOperationCompleted Is Nothing) Then
+            Me.IdleBreakOperationCompleted = AddressOf Me.OnIdleBreakOperationCompleted
+        End If
+        Me.InvokeAsync("IdleBreak", New Object() {inCncName}, Me.IdleBreakOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnIdleBreakOperationCompleted(ByVal arg As Object)
+        If (Not (Me.IdleBreakCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent IdleBreakCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/UpdateIncompletes", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub UpdateIncompletes()
+        Me.Invoke("UpdateIncompletes", New Object(-1) {})
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub UpdateIncompletesAsync()
+        Me.UpdateIncompletesAsync(Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub UpdateIncompletesAsync(ByVal userState As Object)
+        If (Me.UpdateIncompletesOperationCompleted Is Nothing) Then
+            Me.UpdateIncompletesOperationCompleted = AddressOf Me.OnUpdateIncompletesOperationCompleted
+        End If
+        Me.InvokeAsync("UpdateIncompletes", New Object(-1) {}, Me.UpdateIncompletesOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnUpdateIncompletesOperationCompleted(ByVal arg As Object)
+        If (Not (Me.UpdateIncompletesCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent UpdateIncompletesCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/PartRejectionGetLastCycle", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function PartRejectionGetLastCycle(ByVal inCncName As String) As PartRejectionEntry
+        Dim results() As Object = Me.Invoke("PartRejectionGetLastCycle", New Object() {inCncName})
+        Return CType(results(0),PartRejectionEntry)
+    End Function
+    
+    '''<remarks/>
+    Public Overloads Sub PartRejectionGetLastCycleAsync(ByVal inCncName As String)
+        Me.PartRejectionGetLastCycleAsync(inCncName, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub PartRejectionGetLastCycleAsync(ByVal inCncName As String, ByVal userState As Object)
+        If (Me.PartRejectionGetLastCycleOperationCompleted Is Nothing) Then
+            Me.PartRejectionGetLastCycleOperationCompleted = AddressOf Me.OnPartRejectionGetLastCycleOperationCompleted
+        End If
+        Me.InvokeAsync("PartRejectionGetLastCycle", New Object() {inCncName}, Me.PartRejectionGetLastCycleOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnPartRejectionGetLastCycleOperationCompleted(ByVal arg As Object)
+        If (Not (Me.PartRejectionGetLastCycleCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent PartRejectionGetLastCycleCompleted(Me, New PartRejectionGetLastCycleCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/PartRejection", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub PartRejection(ByVal inEntry As PartRejectionEntry)
+        Me.Invoke("PartRejection", New Object() {inEntry})
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub PartRejectionAsync(ByVal inEntry As PartRejectionEntry)
+        Me.PartRejectionAsync(inEntry, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub PartRejectionAsync(ByVal inEntry As PartRejectionEntry, ByVal userState As Object)
+        If (Me.PartRejectionOperationCompleted Is Nothing) Then
+            Me.PartRejectionOperationCompleted = AddressOf Me.OnPartRejectionOperationCompleted
+        End If
+        Me.InvokeAsync("PartRejection", New Object() {inEntry}, Me.PartRejectionOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnPartRejectionOperationCompleted(ByVal arg As Object)
+        If (Not (Me.PartRejectionCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent PartRejectionCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/EmailAddByProfile", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub EmailAddByProfile(ByVal inCncName As String, ByVal inProfile As Integer, ByVal inSubject As String, ByVal inBody As String)
+        Me.Invoke("EmailAddByProfile", New Object() {inCncName, inProfile, inSubject, inBody})
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub EmailAddByProfileAsync(ByVal inCncName As String, ByVal inProfile As Integer, ByVal inSubject As String, ByVal inBody As String)
+        Me.EmailAddByProfileAsync(inCncName, inProfile, inSubject, inBody, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub EmailAddByProfileAsync(ByVal inCncName As String, ByVal inProfile As Integer, ByVal inSubject As String, ByVal inBody As String, ByVal userState As Object)
+        If (Me.EmailAddByProfileOperationCompleted Is Nothing) Then
+            Me.EmailAddByProfileOperationCompleted = AddressOf Me.OnEmailAddByProfileOperationCompleted
+        End If
+        Me.InvokeAsync("EmailAddByProfile", New Object() {inCncName, inProfile, inSubject, inBody}, Me.EmailAddByProfileOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnEmailAddByProfileOperationCompleted(ByVal arg As Object)
+        If (Not (Me.EmailAddByProfileCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent EmailAddByProfileCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/EmailAddManual", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub EmailAddManual(ByVal inCncName As String, ByVal inAddress As String, ByVal inSubject As String, ByVal inBody As String)
+        Me.Invoke("EmailAddManual", New Object() {inCncName, inAddress, inSubject, inBody})
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub EmailAddManualAsync(ByVal inCncName As String, ByVal inAddress As String, ByVal inSubject As String, ByVal inBody As String)
+        Me.EmailAddManualAsync(inCncName, inAddress, inSubject, inBody, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub EmailAddManualAsync(ByVal inCncName As String, ByVal inAddress As String, ByVal inSubject As String, ByVal inBody As String, ByVal userState As Object)
+        If (Me.EmailAddManualOperationCompleted Is Nothing) Then
+            Me.EmailAddManualOperationCompleted = AddressOf Me.OnEmailAddManualOperationCompleted
+        End If
+        Me.InvokeAsync("EmailAddManual", New Object() {inCncName, inAddress, inSubject, inBody}, Me.EmailAddManualOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnEmailAddManualOperationCompleted(ByVal arg As Object)
+        If (Not (Me.EmailAddManualCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent EmailAddManualCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/EmailCancelAll", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub EmailCancelAll()
+        Me.Invoke("EmailCancelAll", New Object(-1) {})
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub EmailCancelAllAsync()
+        Me.EmailCancelAllAsync(Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub EmailCancelAllAsync(ByVal userState As Object)
+        If (Me.EmailCancelAllOperationCompleted Is Nothing) Then
+            Me.EmailCancelAllOperationCompleted = AddressOf Me.OnEmailCancelAllOperationCompleted
+        End If
+        Me.InvokeAsync("EmailCancelAll", New Object(-1) {}, Me.EmailCancelAllOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnEmailCancelAllOperationCompleted(ByVal arg As Object)
+        If (Not (Me.EmailCancelAllCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent EmailCancelAllCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetTimelineDay", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function GetTimelineDay(ByVal inCncName As String, ByVal inDay As Date) As <System.Xml.Serialization.XmlArrayItemAttribute(IsNullable:=false)> TimelineRecord()
+        Dim results() As Object = Me.Invoke("GetTimelineDay", New Object() {inCncName, inDay})
+        Return CType(results(0),TimelineRecord())
+    End Function
+    
+    '''<remarks/>
+    Public Overloads Sub GetTimelineDayAsync(ByVal inCncName As String, ByVal inDay As Date)
+        Me.GetTimelineDayAsync(inCncName, inDay, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub GetTimelineDayAsync(ByVal inCncName As String, ByVal inDay As Date, ByVal userState As Object)
+        If (Me.GetTimelineDayOperationCompleted Is Nothing) Then
+            Me.GetTimelineDayOperationCompleted = AddressOf Me.OnGetTimelineDayOperationCompleted
+        End If
+        Me.InvokeAsync("GetTimelineDay", New Object() {inCncName, inDay}, Me.GetTimelineDayOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnGetTimelineDayOperationCompleted(ByVal arg As Object)
+        If (Not (Me.GetTimelineDayCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent GetTimelineDayCompleted(Me, New GetTimelineDayCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetTimelinePeriod", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function GetTimelinePeriod(ByVal inCncName As String, ByVal inStart As Date, ByVal inFinish As Date) As <System.Xml.Serialization.XmlArrayItemAttribute(IsNullable:=false)> TimelineRecord()
+        Dim results() As Object = Me.Invoke("GetTimelinePeriod", New Object() {inCncName, inStart, inFinish})
+        Return CType(results(0),TimelineRecord())
+    End Function
+    
+    '''<remarks/>
+    Public Overloads Sub GetTimelinePeriodAsync(ByVal inCncName As String, ByVal inStart As Date, ByVal inFinish As Date)
+        Me.GetTimelinePeriodAsync(inCncName, inStart, inFinish, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub GetTimelinePeriodAsync(ByVal inCncName As String, ByVal inStart As Date, ByVal inFinish As Date, ByVal userState As Object)
+        If (Me.GetTimelinePeriodOperationCompleted Is Nothing) Then
+            Me.GetTimelinePeriodOperationCompleted = AddressOf Me.OnGetTimelinePeriodOperationCompleted
+        End If
+        Me.InvokeAsync("GetTimelinePeriod", New Object() {inCncName, inStart, inFinish}, Me.GetTimelinePeriodOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnGetTimelinePeriodOperationCompleted(ByVal arg As Object)
+        If (Not (Me.GetTimelinePeriodCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent GetTimelinePeriodCompleted(Me, New GetTimelinePeriodCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetTimelinePeriodSecs", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function GetTimelinePeriodSecs(ByVal inCncName As String, ByVal inStart As Date, ByVal inSeconds As Integer) As <System.Xml.Serialization.XmlArrayItemAttribute(IsNullable:=false)> TimelineRecord()
+        Dim results() As Object = Me.Invoke("GetTimelinePeriodSecs", New Object() {inCncName, inStart, inSeconds})
+        Return CType(results(0),TimelineRecord())
+    End Function
+    
+    '''<remarks/>
+    Public Overloads Sub GetTimelinePeriodSecsAsync(ByVal inCncName As String, ByVal inStart As Date, ByVal inSeconds As Integer)
+        Me.GetTimelinePeriodSecsAsync(inCncName, inStart, inSeconds, Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub GetTimelinePeriodSecsAsync(ByVal inCncName As String, ByVal inStart As Date, ByVal inSeconds As Integer, ByVal userState As Object)
+        If (Me.GetTimelinePeriodSecsOperationCompleted Is Nothing) Then
+            Me.GetTimelinePeriodSecsOperationCompleted = AddressOf Me.OnGetTimelinePeriodSecsOperationCompleted
+        End If
+        Me.InvokeAsync("GetTimelinePeriodSecs", New Object() {inCncName, inStart, inSeconds}, Me.GetTimelinePeriodSecsOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnGetTimelinePeriodSecsOperationCompleted(ByVal arg As Object)
+        If (Not (Me.GetTimelinePeriodSecsCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent GetTimelinePeriodSecsCompleted(Me, New GetTimelinePeriodSecsCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetServerTime", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function GetServerTime() As Date
+        Dim results() As Object = Me.Invoke("GetServerTime", New Object(-1) {})
+        Return CType(results(0),Date)
+    End Function
+    
+    '''<remarks/>
+    Public Overloads Sub GetServerTimeAsync()
+        Me.GetServerTimeAsync(Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub GetServerTimeAsync(ByVal userState As Object)
+        If (Me.GetServerTimeOperationCompleted Is Nothing) Then
+            Me.GetServerTimeOperationCompleted = AddressOf Me.OnGetServerTimeOperationCompleted
+        End If
+        Me.InvokeAsync("GetServerTime", New Object(-1) {}, Me.GetServerTimeOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnGetServerTimeOperationCompleted(ByVal arg As Object)
+        If (Not (Me.GetServerTimeCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent GetServerTimeCompleted(Me, New GetServerTimeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/RTGetCurrentShift", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function RTGetCurrentShift() As Short
+        Dim results() As Object = Me.Invoke("RTGetCurrentShift", New Object(-1) {})
+        Return CType(results(0),Short)
+    End Function
+    
+    '''<remarks/>
+    Public Overloads Sub RTGetCurrentShiftAsync()
+        Me.RTGetCurrentShiftAsync(Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub RTGetCurrentShiftAsync(ByVal userState As Object)
+        If (Me.RTGetCurrentShiftOperationCompleted Is Nothing) Then
+            Me.RTGetCurrentShiftOperationCompleted = AddressOf Me.OnRTGetCurrentShiftOperationCompleted
+        End If
+        Me.InvokeAsync("RTGetCurrentShift", New Object(-1) {}, Me.RTGetCurrentShiftOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnRTGetCurrentShiftOperationCompleted(ByVal arg As Object)
+        If (Not (Me.RTGetCurrentShiftCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent RTGetCurrentShiftCompleted(Me, New RTGetCurrentShiftCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/Test", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function Test() As String
+        Dim results() As Object = Me.Invoke("Test", New Object(-1) {})
+        Return CType(results(0),String)
+    End Function
+    
+    '''<remarks/>
+    Public Overloads Sub TestAsync()
+        Me.TestAsync(Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub TestAsync(ByVal userState As Object)
+        If (Me.TestOperationCompleted Is Nothing) Then
+            Me.TestOperationCompleted = AddressOf Me.OnTestOperationCompleted
+        End If
+        Me.InvokeAsync("Test", New Object(-1) {}, Me.TestOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnTestOperationCompleted(ByVal arg As Object)
+        If (Not (Me.TestCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent TestCompleted(Me, New TestCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ServerTime", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ServerTime() As Date
+        Dim results() As Object = Me.Invoke("ServerTime", New Object(-1) {})
+        Return CType(results(0),Date)
+    End Function
+    
+    '''<remarks/>
+    Public Overloads Sub ServerTimeAsync()
+        Me.ServerTimeAsync(Nothing)
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub ServerTimeAsync(ByVal userState As Object)
+        If (Me.ServerTimeOperationCompleted Is Nothing) Then
+            Me.ServerTimeOperationCompleted = AddressOf Me.OnServerTimeOperationCompleted
+        End If
+        Me.InvokeAsync("ServerTime", New Object(-1) {}, Me.ServerTimeOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnServerTimeOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ServerTimeCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ServerTimeCompleted(Me, New ServerTimeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    '''<remarks/>
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetAllStatuses", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub GetAllStatuses(ByRef outRecordsReturned As Short, <System.Xml.Serialization.XmlArrayItemAttribute(IsNullable:=false)> ByRef outRecords() As MachineStatus)
+        Dim results() As Object = Me.Invoke("GetAllStatuses", New Object() {outRecordsReturned, outRecords})
+        outRecordsReturned = CType(results(0),Short)
+        outRecords = CType(results(1),MachineStatus())
+    End Sub
+    
+    '''<remarks/>
+    Public Overloads Sub GetAllStatusesAsync(ByVal outRecordsReturned As Short, ByVal outRecords() As MachineStatus)
+        Me.GetAllStatusesAsync(outRecordsReturned, outRecords, Nothing)
+    End Sub
+    
 End Class
