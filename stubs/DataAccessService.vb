@@ -1,6 +1,8 @@
 ' Stand-in for the DataAccess web service: plain and in memory. One MachineStatus record per machine, every
 ' answer computed from what callers sent or from appsettings.json. A machine exists once it is configured
 ' there or registered by VerifyCncExists; a call naming another machine answers with a SOAP fault.
+' Array parameters carry no XmlArrayItem attribute: SoapCore would take its empty ElementName as the item
+' name and read no items. Without it the items are named after their type, as the client writes them.
 
 Public Class MachineRecord
     Public Status As New MachineStatus()
@@ -490,11 +492,11 @@ Public Class DataAccessService
     End Sub
 
     ' Job 15: alarms.
-    <OperationContract> Public Sub SetAlarms(ByVal inCncName As String, <XmlArrayItem(IsNullable:=False)> ByVal inValue As AlarmListItem())
+    <OperationContract> Public Sub SetAlarms(ByVal inCncName As String, ByVal inValue As AlarmListItem())
         Change(inCncName, Sub(m) m.Alarms = If(inValue, {}))
     End Sub
 
-    <OperationContract> Public Function GetAlarms(ByVal inCncName As String) As <XmlArrayItem(IsNullable:=False)> AlarmListItem()
+    <OperationContract> Public Function GetAlarms(ByVal inCncName As String) As AlarmListItem()
         Return Machine(inCncName).Alarms
     End Function
 
@@ -503,11 +505,11 @@ Public Class DataAccessService
     End Sub
 
     ' Job 16: PMC bits, kept by address.
-    <OperationContract> Public Function GetPmcBits(ByVal inCncName As String) As <XmlArrayItem(IsNullable:=False)> PmcBitListItem()
+    <OperationContract> Public Function GetPmcBits(ByVal inCncName As String) As PmcBitListItem()
         Return Machine(inCncName).PmcBits.Values.ToArray()
     End Function
 
-    <OperationContract> Public Sub SetPmcBits(ByVal inCncName As String, <XmlArrayItem(IsNullable:=False)> ByVal inValues As PmcBitListItem())
+    <OperationContract> Public Sub SetPmcBits(ByVal inCncName As String, ByVal inValues As PmcBitListItem())
         For Each v In If(inValues, {})
             SetPmcBit(inCncName, v.Address, v)
         Next
@@ -532,11 +534,11 @@ Public Class DataAccessService
     End Sub
 
     ' Job 17: macro variables, kept by address.
-    <OperationContract> Public Function GetVariables(ByVal inCncName As String) As <XmlArrayItem(IsNullable:=False)> VariableListItem()
+    <OperationContract> Public Function GetVariables(ByVal inCncName As String) As VariableListItem()
         Return Machine(inCncName).Variables.Values.ToArray()
     End Function
 
-    <OperationContract> Public Sub SetVariables(ByVal inCncName As String, <XmlArrayItem(IsNullable:=False)> ByVal inValues As VariableListItem())
+    <OperationContract> Public Sub SetVariables(ByVal inCncName As String, ByVal inValues As VariableListItem())
         For Each v In If(inValues, {})
             SetVariable(inCncName, v.Address, v)
         Next
@@ -560,24 +562,24 @@ Public Class DataAccessService
     End Sub
 
     ' Job 18: offsets.
-    <OperationContract> Public Function GetWorkpieceOffsets(ByVal inCncName As String) As <XmlArrayItem(IsNullable:=False)> WorkpieceOffsetListItem()
+    <OperationContract> Public Function GetWorkpieceOffsets(ByVal inCncName As String) As WorkpieceOffsetListItem()
         Return Machine(inCncName).WorkpieceOffsets
     End Function
 
-    <OperationContract> Public Sub SetWorkpieceOffsets(ByVal inCncName As String, <XmlArrayItem(IsNullable:=False)> ByVal inValues As WorkpieceOffsetListItem())
+    <OperationContract> Public Sub SetWorkpieceOffsets(ByVal inCncName As String, ByVal inValues As WorkpieceOffsetListItem())
         Change(inCncName, Sub(m) m.WorkpieceOffsets = If(inValues, {}))
     End Sub
 
-    <OperationContract> Public Function GetToolOffsets(ByVal inCncName As String) As <XmlArrayItem(IsNullable:=False)> ToolOffsetListItem()
+    <OperationContract> Public Function GetToolOffsets(ByVal inCncName As String) As ToolOffsetListItem()
         Return Machine(inCncName).ToolOffsets
     End Function
 
-    <OperationContract> Public Sub SetToolOffsets(ByVal inCncName As String, <XmlArrayItem(IsNullable:=False)> ByVal inValues As ToolOffsetListItem())
+    <OperationContract> Public Sub SetToolOffsets(ByVal inCncName As String, ByVal inValues As ToolOffsetListItem())
         Change(inCncName, Sub(m) m.ToolOffsets = If(inValues, {}))
     End Sub
 
     ' Job 19: settings, kept by address with their update time, and parameters.
-    <OperationContract> Public Sub SetSettings(ByVal inCncName As String, <XmlArrayItem(IsNullable:=False)> ByVal inValues As SettingListItem())
+    <OperationContract> Public Sub SetSettings(ByVal inCncName As String, ByVal inValues As SettingListItem())
         Change(inCncName, Sub(m)
                               For Each v In If(inValues, {})
                                   m.Settings(v.Address) = New SettingListItem2 With {.CncName = m.Status.Name, .Address = v.Address, .Value = v.Value, .Path = v.Path, .ValueUpdated = Now}
@@ -595,11 +597,11 @@ Public Class DataAccessService
         Return setting.Value
     End Function
 
-    <OperationContract> Public Function GetSettingWatchlist(ByVal inCncName As String) As <XmlArrayItem(IsNullable:=False)> SettingListItem2()
+    <OperationContract> Public Function GetSettingWatchlist(ByVal inCncName As String) As SettingListItem2()
         Return Machine(inCncName).Settings.Values.ToArray()
     End Function
 
-    <OperationContract> Public Sub SetParameters(ByVal inCncName As String, <XmlArrayItem(IsNullable:=False)> ByVal inValues As ParameterListItem())
+    <OperationContract> Public Sub SetParameters(ByVal inCncName As String, ByVal inValues As ParameterListItem())
         Change(inCncName, Sub(m)
                               For Each v In If(inValues, {})
                                   m.Parameters(v.Address) = v
@@ -641,18 +643,18 @@ Public Class DataAccessService
     End Sub
 
     ' Job 22: timeline, from the recorded status changes.
-    <OperationContract> Public Function GetTimelineDay(ByVal inCncName As String, ByVal inDay As Date) As <XmlArrayItem(IsNullable:=False)> TimelineRecord()
+    <OperationContract> Public Function GetTimelineDay(ByVal inCncName As String, ByVal inDay As Date) As TimelineRecord()
         Return GetTimelinePeriod(inCncName, inDay.Date, inDay.Date.AddDays(1))
     End Function
 
-    <OperationContract> Public Function GetTimelinePeriod(ByVal inCncName As String, ByVal inStart As Date, ByVal inFinish As Date) As <XmlArrayItem(IsNullable:=False)> TimelineRecord()
+    <OperationContract> Public Function GetTimelinePeriod(ByVal inCncName As String, ByVal inStart As Date, ByVal inFinish As Date) As TimelineRecord()
         Dim m = Machine(inCncName)
         SyncLock m
             Return m.Timeline.Where(Function(t) t.moment >= inStart AndAlso t.moment < inFinish).ToArray()
         End SyncLock
     End Function
 
-    <OperationContract> Public Function GetTimelinePeriodSecs(ByVal inCncName As String, ByVal inStart As Date, ByVal inSeconds As Integer) As <XmlArrayItem(IsNullable:=False)> TimelineRecord()
+    <OperationContract> Public Function GetTimelinePeriodSecs(ByVal inCncName As String, ByVal inStart As Date, ByVal inSeconds As Integer) As TimelineRecord()
         Return GetTimelinePeriod(inCncName, inStart, inStart.AddSeconds(inSeconds))
     End Function
 
@@ -706,7 +708,7 @@ Public Class DataAccessService
         End SyncLock
     End Function
 
-    <OperationContract> Public Sub GetAllStatuses(ByRef outRecordsReturned As Short, <XmlArrayItem(IsNullable:=False)> ByRef outRecords As MachineStatus())
+    <OperationContract> Public Sub GetAllStatuses(ByRef outRecordsReturned As Short, ByRef outRecords As MachineStatus())
         outRecords = AllStatuses()
         For Each s In outRecords
             s.ServerTime = Now
@@ -715,7 +717,7 @@ Public Class DataAccessService
     End Sub
 
     ' An empty text filter, and Unknown as status filter, let every machine through.
-    <OperationContract> Public Sub GetFilteredStatuses(ByRef outRecordsReturned As Short, <XmlArrayItem(IsNullable:=False)> ByRef outRecords As MachineStatus(), ByVal inCncNameFilter As String, ByVal inCncGroupFilter As String, ByVal inCncStatusFilter As RTCncStatusCode, ByVal inPartIdFilter As String, ByVal inModeFilter As String, ByVal inIdleReasonFilter As String, ByVal inSortType As SortType, ByVal inSortField As String)
+    <OperationContract> Public Sub GetFilteredStatuses(ByRef outRecordsReturned As Short, ByRef outRecords As MachineStatus(), ByVal inCncNameFilter As String, ByVal inCncGroupFilter As String, ByVal inCncStatusFilter As RTCncStatusCode, ByVal inPartIdFilter As String, ByVal inModeFilter As String, ByVal inIdleReasonFilter As String, ByVal inSortType As SortType, ByVal inSortField As String)
         Dim same = Function(filter As String, value As String) String.IsNullOrEmpty(filter) OrElse String.Equals(filter, value, StringComparison.OrdinalIgnoreCase)
         GetAllStatuses(outRecordsReturned, outRecords)
         Dim found = outRecords.Where(Function(s) (String.IsNullOrEmpty(inCncNameFilter) OrElse s.Name.Contains(inCncNameFilter, StringComparison.OrdinalIgnoreCase)) AndAlso same(inCncGroupFilter, s.ViewGroup) AndAlso (inCncStatusFilter = RTCncStatusCode.Unknown OrElse s.Status = inCncStatusFilter) AndAlso same(inPartIdFilter, s.PartID) AndAlso same(inModeFilter, s.MachineMode) AndAlso same(inIdleReasonFilter, s.IdleReason))
