@@ -136,6 +136,11 @@ Public Class RuleTests
 
     <Fact>
     Public Sub CancelAsyncCancelsThePendingCall()
+        ' A loopback listener whose backlog takes the connection and never answers, so the call is
+        ' still pending when it is cancelled.
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        client.Url = "http://" & listener.LocalEndpoint.ToString() & "/DataAccess.asmx"
         Dim done As New ManualResetEvent(False)
         Dim completed As GetMachineListCompletedEventArgs = Nothing
         AddHandler client.GetMachineListCompleted, Sub(sender, e)
@@ -149,5 +154,6 @@ Public Class RuleTests
         Assert.True(completed.Cancelled)
         Assert.Same(state, completed.UserState)
         Assert.Throws(Of InvalidOperationException)(Function() completed.Result)
+        listener.Stop()
     End Sub
 End Class
