@@ -535,7 +535,7 @@ Partial Public Class DataAccess
     '''<remarks/>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/SetPmcBits", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Sub SetPmcBits(ByVal inCncName As String, <System.Xml.Serialization.XmlArrayItemAttribute(IsNullable:=false)> ByVal inValues() As PmcBitListItem)
-        ' The parameter here is named inValues, plural, unlike the other setters. In the wrapped
+        ' The parameter here is named inValues, plural, unlike the single-value setters. In the wrapped
         ' literal style a parameter name becomes the request element name, so renaming it to match
         ' the others would change the message the service receives.
         Me.Invoke("SetPmcBits", New Object() {inCncName, inValues})

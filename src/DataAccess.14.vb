@@ -425,8 +425,7 @@ Partial Public Class DataAccess
     End Sub
     
     ''' <summary>
-    ''' The diagnostics text is writable from the client, unlike the cycle start time and the
-    ''' idle reason.
+    ''' The diagnostics text is writable from the client, unlike the cycle start time.
     ''' </summary>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/SetDiags", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Sub SetDiags(ByVal inCncName As String, ByVal inValue As String)
@@ -575,7 +574,7 @@ Partial Public Class DataAccess
     End Sub
     
     ''' <summary>
-    ''' The idle reason is read-only in this client and comes back as text.
+    ''' The idle reason comes back as text. SetIdleReason writes it.
     ''' </summary>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetIdleReason", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function GetIdleReason(ByVal inCncName As String) As String

@@ -1210,7 +1210,7 @@ Public Class GetToolOffsetsCompletedEventArgs
 End Class
 
 ''' <summary>
-''' The only arguments here with two result slots: the setting's value in slot 0 and its update
+''' The only arguments in this file with two result slots: the setting's value in slot 0 and its update
 ''' time in slot 1.
 ''' </summary>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0"),  _

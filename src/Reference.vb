@@ -340,7 +340,7 @@ Public Class MachineStatus
     Private partIDField As String
     
     ''' <summary>
-    ''' The property names in this class are written in capitals, such as CNC and CDID, and XML
+    ''' The property names in this class are written in capitals, such as PartID and OEE, and XML
     ''' element names are case sensitive. Keep the exact spelling.
     ''' </summary>
     Private partCountField As String
