@@ -94,7 +94,7 @@ Public Class DataAccessService
         Return If(config.GetSection(key).Get(Of String())(), {})
     End Function
 
-    ' Job 2: registering and renaming machines.
+    ' Registering and renaming machines.
     <OperationContract> Public Sub VerifyCncExists(ByVal inCncName As String)
         SyncLock machines
             If Not machines.ContainsKey(inCncName) Then Register(inCncName)
@@ -123,7 +123,7 @@ Public Class DataAccessService
         Return Machine(inCncName).Status.LastUpdate
     End Function
 
-    ' Job 3: machine mode.
+    ' Machine mode.
     <OperationContract> Public Function GetMode(ByVal inCncName As String) As String
         Return Machine(inCncName).Status.MachineMode
     End Function
@@ -147,7 +147,7 @@ Public Class DataAccessService
         Return Machine(inCncName).Status.MachineModeBegan
     End Function
 
-    ' Job 4: status and availability; each status change is recorded for the timeline.
+    ' Status and availability; each status change is recorded for the timeline.
     <OperationContract> Public Function GetStatus(ByVal inCncName As String) As RTCncStatusCode
         Return Machine(inCncName).Status.Status
     End Function
@@ -193,7 +193,7 @@ Public Class DataAccessService
                           End Sub)
     End Sub
 
-    ' Job 5: part counters and batches.
+    ' Part counters and batches.
     <OperationContract> Public Function GetPartCount(ByVal inCncName As String) As Integer
         Return CInt(Machine(inCncName).Status.PartCount)
     End Function
@@ -242,7 +242,7 @@ Public Class DataAccessService
         Change(inCncName, Sub(m) m.Status.BatchQty = inValue)
     End Sub
 
-    ' Job 6: serial numbers.
+    ' Serial numbers.
     <OperationContract> Public Function SerialNumberManualIncrement(ByVal inCncName As String) As Long
         Dim serial As Long
         Change(inCncName, Sub(m)
@@ -256,7 +256,7 @@ Public Class DataAccessService
         Return Machine(inCncName).Status.Serial
     End Function
 
-    ' Job 7: part and job identity.
+    ' Part and job identity.
     <OperationContract> Public Function GetPartId(ByVal inCncName As String) As String
         Return Machine(inCncName).Status.PartID
     End Function
@@ -285,7 +285,7 @@ Public Class DataAccessService
         Return AllStatuses().Select(Function(s) s.PartID).Where(Function(p) Not String.IsNullOrEmpty(p) AndAlso p.Contains(If(inFilter, ""), StringComparison.OrdinalIgnoreCase)).Distinct().OrderBy(Function(p) p).Take(Math.Max(0, inMaxReturned)).ToArray()
     End Function
 
-    ' Job 8: program position.
+    ' Program position.
     <OperationContract> Public Function GetTool(ByVal inCncName As String) As Integer
         Return Machine(inCncName).Status.CurrentTool
     End Function
@@ -338,7 +338,7 @@ Public Class DataAccessService
         Return Machine(inCncName).Status.CycleStarted
     End Function
 
-    ' Job 9: overrides and spindle load.
+    ' Overrides and spindle load.
     <OperationContract> Public Function GetFeedrateOverride(ByVal inCncName As String) As Double
         Return Machine(inCncName).Status.FeedOverride
     End Function
@@ -371,7 +371,7 @@ Public Class DataAccessService
         Change(inCncName, Sub(m) m.Status.SpindleLoad = CDec(inValue))
     End Sub
 
-    ' Job 10: hour meters.
+    ' Hour meters.
     <OperationContract> Public Function GetPowerOnHours(ByVal inCncName As String) As Integer
         Return CInt(Machine(inCncName).Status.PowerOnHours)
     End Function
@@ -388,7 +388,7 @@ Public Class DataAccessService
         Change(inCncName, Sub(m) m.Status.RuntimeHours = inValue)
     End Sub
 
-    ' Job 11: operator.
+    ' Operator.
     <OperationContract> Public Function GetCncOperator(ByVal inCncName As String) As String
         Return Machine(inCncName).Status.OperatorName
     End Function
@@ -404,7 +404,7 @@ Public Class DataAccessService
         Return Machine(inCncName).Status.OperatorLoginTime
     End Function
 
-    ' Job 12: message, diagnostics and link.
+    ' Message, diagnostics and link.
     <OperationContract> Public Function GetMessage(ByVal inCncName As String) As String
         Return Machine(inCncName).Status.Message
     End Function
@@ -429,7 +429,7 @@ Public Class DataAccessService
         Change(inCncName, Sub(m) m.Link = inValue)
     End Sub
 
-    ' Job 13: custom fields and their lists of values.
+    ' Custom fields and their lists of values.
     <OperationContract> Public Function GetCustomText1(ByVal inCncName As String) As String
         Return Machine(inCncName).Status.Custom1
     End Function
@@ -482,7 +482,7 @@ Public Class DataAccessService
         Return Values("Custom3Values")
     End Function
 
-    ' Job 14: watched values.
+    ' Watched values.
     <OperationContract> Public Function GetWatchedValues(ByVal inCncName As String) As String()
         Return Machine(inCncName).WatchedValues
     End Function
@@ -491,7 +491,7 @@ Public Class DataAccessService
         Change(inCncName, Sub(m) m.WatchedValues = inValue)
     End Sub
 
-    ' Job 15: alarms.
+    ' Alarms.
     <OperationContract> Public Sub SetAlarms(ByVal inCncName As String, ByVal inValue As AlarmListItem())
         Change(inCncName, Sub(m) m.Alarms = If(inValue, {}))
     End Sub
@@ -504,7 +504,7 @@ Public Class DataAccessService
         Change(inCncName, Sub(m) m.Alarms = {})
     End Sub
 
-    ' Job 16: PMC bits, kept by address.
+    ' PMC bits, kept by address.
     <OperationContract> Public Function GetPmcBits(ByVal inCncName As String) As PmcBitListItem()
         Return Machine(inCncName).PmcBits.Values.ToArray()
     End Function
@@ -533,7 +533,7 @@ Public Class DataAccessService
         Change(inCncName, Sub(m) m.PmcBits.Clear())
     End Sub
 
-    ' Job 17: macro variables, kept by address.
+    ' Macro variables, kept by address.
     <OperationContract> Public Function GetVariables(ByVal inCncName As String) As VariableListItem()
         Return Machine(inCncName).Variables.Values.ToArray()
     End Function
@@ -561,7 +561,7 @@ Public Class DataAccessService
         Change(inCncName, Sub(m) m.Variables.Clear())
     End Sub
 
-    ' Job 18: offsets.
+    ' Offsets.
     <OperationContract> Public Function GetWorkpieceOffsets(ByVal inCncName As String) As WorkpieceOffsetListItem()
         Return Machine(inCncName).WorkpieceOffsets
     End Function
@@ -578,7 +578,7 @@ Public Class DataAccessService
         Change(inCncName, Sub(m) m.ToolOffsets = If(inValues, {}))
     End Sub
 
-    ' Job 19: settings, kept by address with their update time, and parameters.
+    ' Settings, kept by address with their update time, and parameters.
     <OperationContract> Public Sub SetSettings(ByVal inCncName As String, ByVal inValues As SettingListItem())
         Change(inCncName, Sub(m)
                               For Each v In If(inValues, {})
@@ -610,12 +610,12 @@ Public Class DataAccessService
                           End Sub)
     End Sub
 
-    ' Job 20: probe values.
+    ' Probe values.
     <OperationContract> Public Sub SetProbeValue(ByVal inCncName As String, ByVal inMinValue As Double, ByVal inMaxValue As Double, ByVal inMeasurementType As String, ByVal inFeatureName As String, ByVal inValue As Double)
         Change(inCncName, Sub(m) Console.WriteLine("{0}: probe {1} {2} = {3} ({4} .. {5}){6}", m.Status.Name, inFeatureName, inMeasurementType, inValue, inMinValue, inMaxValue, If(inValue < inMinValue OrElse inValue > inMaxValue, " out of tolerance", "")))
     End Sub
 
-    ' Job 21: cycle and idle breaks.
+    ' Cycle and idle breaks.
     <OperationContract> Public Sub CycleBreak(ByVal inCncName As String)
         Change(inCncName, Sub(m)
                               Dim s = m.Status
@@ -642,7 +642,7 @@ Public Class DataAccessService
         Next
     End Sub
 
-    ' Job 22: timeline, from the recorded status changes.
+    ' Timeline, from the recorded status changes.
     <OperationContract> Public Function GetTimelineDay(ByVal inCncName As String, ByVal inDay As Date) As TimelineRecord()
         Return GetTimelinePeriod(inCncName, inDay.Date, inDay.Date.AddDays(1))
     End Function
@@ -658,7 +658,7 @@ Public Class DataAccessService
         Return GetTimelinePeriod(inCncName, inStart, inStart.AddSeconds(inSeconds))
     End Function
 
-    ' Job 23: part rejection, against the last closed cycle.
+    ' Part rejection, against the last closed cycle.
     <OperationContract> Public Function PartRejectionGetLastCycle(ByVal inCncName As String) As PartRejectionEntry
         Return Machine(inCncName).LastCycle
     End Function
@@ -672,7 +672,7 @@ Public Class DataAccessService
                             End Sub)
     End Sub
 
-    ' Job 24: a queue of pending emails.
+    ' A queue of pending emails.
     Private Sub QueueEmail(ByVal inCncName As String, ByVal recipient As String, ByVal inSubject As String, ByVal inBody As String)
         Change(inCncName, Sub(m)
                               SyncLock emails
@@ -701,7 +701,7 @@ Public Class DataAccessService
         Next
     End Sub
 
-    ' Job 25: status overviews.
+    ' Status overviews.
     Private Function AllStatuses() As MachineStatus()
         SyncLock machines
             Return machines.Values.Select(Function(m) m.Status).OrderBy(Function(s) s.Name).ToArray()
@@ -736,7 +736,7 @@ Public Class DataAccessService
         End SyncLock
     End Sub
 
-    ' Job 26: machine directory, groups, map and licence.
+    ' Machine directory, groups, map and licence.
     <OperationContract> Public Function GetMachineList() As String()
         Return AllStatuses().Select(Function(s) s.Name).ToArray()
     End Function
@@ -785,7 +785,7 @@ Public Class DataAccessService
         Return False
     End Function
 
-    ' Job 27: the stand-in's clock, shifts and lists of permitted values.
+    ' The stand-in's clock, shifts and lists of permitted values.
     <OperationContract> Public Function GetServerTime() As Date
         Return Now
     End Function
