@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Imports System.Threading
 
-' The rules and error paths that the jobs rest on.
+' The rules and error paths that the operations rest on.
 <Collection("StandIn")>
 Public Class RuleTests
     Private ReadOnly client As New DataAccess()
@@ -41,7 +41,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub RenameRefusesAnExistingName()
-        Dim cnc = JobTests.NewMachine(client), other = JobTests.NewMachine(client)
+        Dim cnc = OperationTests.NewMachine(client), other = OperationTests.NewMachine(client)
         Assert.ThrowsAny(Of SoapException)(Sub() client.Rename(cnc, other))
         client.SetJob(cnc, "Kept")
         Assert.Equal("Kept", client.GetJob(cnc))
@@ -49,14 +49,14 @@ Public Class RuleTests
 
     <Fact>
     Public Sub PartRejectionNeedsAClosedCycle()
-        Dim cnc = JobTests.NewMachine(client)
+        Dim cnc = OperationTests.NewMachine(client)
         Assert.Null(client.PartRejectionGetLastCycle(cnc))
         Assert.ThrowsAny(Of SoapException)(Sub() client.PartRejection(New PartRejectionEntry With {.CNC = cnc, .RejectedCount = 1}))
     End Sub
 
     <Fact>
     Public Sub SingleStatusFoundAndNotFound()
-        Dim cnc = JobTests.NewMachine(client)
+        Dim cnc = OperationTests.NewMachine(client)
         client.SetPartId(cnc, "P-S")
         Dim found As Boolean, record As MachineStatus = Nothing
         client.GetSingleStatus(cnc, found, record)
@@ -69,7 +69,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub SettingLastValueOfAnUnsetAddress()
-        Dim cnc = JobTests.NewMachine(client)
+        Dim cnc = OperationTests.NewMachine(client)
         Dim updated = Now
         Assert.Null(client.SettingGetlastvalue(cnc, "9999", updated))
         Assert.Equal(Date.MinValue, updated)
@@ -104,7 +104,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub AsyncByRefResultsComeInTheEventArguments()
-        Dim cnc = JobTests.NewMachine(client)
+        Dim cnc = OperationTests.NewMachine(client)
         client.SetSettings(cnc, {New SettingListItem With {.Address = "A1", .Value = "On"}})
         Dim done As New CountdownEvent(3)
         Dim setting As SettingGetlastvalueCompletedEventArgs = Nothing

@@ -1,6 +1,6 @@
-' One test for each job of the library, against the stand-in service.
+' One test for each area of the library's operations, against the stand-in service.
 <Collection("StandIn")>
-Public Class JobTests
+Public Class OperationTests
     Private ReadOnly client As New DataAccess()
 
     Friend Shared Function NewMachine(ByVal client As DataAccess) As String
@@ -14,7 +14,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job01_ClientFromConfiguration()
+    Public Sub ClientFromConfiguration()
         Assert.Equal("http://localhost:5080/DataAccess.asmx", client.Url)
         Assert.True(client.UseDefaultCredentials)
         client.Url = "http://localhost:6000/DataAccess.asmx"
@@ -33,7 +33,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job02_RegisterAndRenameMachines()
+    Public Sub RegisterAndRenameMachines()
         Dim cnc = NewMachine(client)
         client.SetJob(cnc, "J1")
         client.VerifyCncExists(cnc)
@@ -51,7 +51,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job03_MachineMode()
+    Public Sub MachineMode()
         Dim cnc = NewMachine(client)
         client.SetMode(cnc, "Setup")
         Dim started = client.GetModeStartTime(cnc)
@@ -66,7 +66,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job04_StatusAndAvailability()
+    Public Sub StatusAndAvailability()
         Dim cnc = NewMachine(client)
         Dim before = Now
         client.SetStatus(cnc, RTCncStatusCode.Alarm)
@@ -85,7 +85,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job05_PartCountersAndBatches()
+    Public Sub PartCountersAndBatches()
         Dim cnc = NewMachine(client)
         client.SetPartCount(cnc, 12)
         client.SetPermPartCount(cnc, 3400)
@@ -102,7 +102,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job06_SerialNumbers()
+    Public Sub SerialNumbers()
         Dim cnc = NewMachine(client)
         Assert.Equal(0L, client.GetSerialNumber(cnc))
         Assert.Equal(1L, client.SerialNumberManualIncrement(cnc))
@@ -111,7 +111,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job07_PartAndJobIdentity()
+    Public Sub PartAndJobIdentity()
         Dim tag = Guid.NewGuid().ToString("N")
         Dim first = NewMachine(client), second = NewMachine(client), third = NewMachine(client)
         client.SetPartId(first, tag & "-B")
@@ -126,7 +126,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job08_ProgramPosition()
+    Public Sub ProgramPosition()
         Dim cnc = NewMachine(client)
         client.SetTool(cnc, 12)
         client.SetBlock(cnc, 123456789012L)
@@ -146,7 +146,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job09_OverridesAndSpindleLoad()
+    Public Sub OverridesAndSpindleLoad()
         Dim cnc = NewMachine(client)
         client.SetFeedrateOverride(cnc, 110)
         client.SetRapidOverride(cnc, 25)
@@ -159,7 +159,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job10_HourMeters()
+    Public Sub HourMeters()
         Dim cnc = NewMachine(client)
         client.SetPowerOnHours(cnc, 15000)
         client.SetRuntimeHours(cnc, 9000)
@@ -168,7 +168,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job11_Operator()
+    Public Sub CncOperator()
         Dim cnc = NewMachine(client)
         Dim before = Now
         client.SetCncOperator(cnc, "Ann")
@@ -181,7 +181,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job12_MessageDiagnosticsAndLink()
+    Public Sub MessageDiagnosticsAndLink()
         Dim cnc = NewMachine(client)
         client.SetMessage(cnc, "Check coolant")
         client.SetDiags(cnc, "Servo temp 41")
@@ -193,7 +193,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job13_CustomFields()
+    Public Sub CustomFields()
         Dim cnc = NewMachine(client)
         client.SetCustomText1(cnc, "Steel")
         client.SetCustomText2(cnc, "Customer A")
@@ -211,14 +211,14 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job14_WatchedValues()
+    Public Sub WatchedValues()
         Dim cnc = NewMachine(client)
         client.SetWatchedValues(cnc, {"Spindle=1200", "Coolant=On"})
         Assert.Equal({"Spindle=1200", "Coolant=On"}, client.GetWatchedValues(cnc))
     End Sub
 
     <Fact>
-    Public Sub Job15_Alarms()
+    Public Sub Alarms()
         Dim cnc = NewMachine(client)
         client.SetAlarms(cnc, {New AlarmListItem With {.Number = "1001", .Text = "Door open", .Active = True}, New AlarmListItem With {.Number = "2002", .Text = "Low air", .Type = AlarmType.Operator_Message}})
         Dim alarms = client.GetAlarms(cnc)
@@ -230,7 +230,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job16_PmcBits()
+    Public Sub PmcBits()
         Dim cnc = NewMachine(client)
         client.SetPmcBits(cnc, {New PmcBitListItem With {.Address = "X8.4", .BitOn = True}, New PmcBitListItem With {.Address = "Y2.0"}})
         client.SetPmcBit(cnc, "Y2.0", New PmcBitListItem With {.BitOn = True, .WatchType = PmcBitWatchType.Bit_On})
@@ -243,7 +243,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job17_MacroVariables()
+    Public Sub MacroVariables()
         Dim cnc = NewMachine(client)
         client.SetVariables(cnc, {New VariableListItem With {.Address = 500, .Value = 1.25}, New VariableListItem With {.Address = 100, .Value = 3}})
         client.SetVariable(cnc, 500, New VariableListItem With {.Value = 2.5, .VarType = VariableTypes.Macro, .WatchType = VariableWatchType.Above_Max})
@@ -256,7 +256,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job18_Offsets()
+    Public Sub Offsets()
         Dim cnc = NewMachine(client)
         client.SetWorkpieceOffsets(cnc, {New WorkpieceOffsetListItem With {.Type = "G54", .Axis = "X", .Value = -120.5}})
         client.SetToolOffsets(cnc, {New ToolOffsetListItem With {.Type = "Length", .Tool = "T1", .Value = 80.25}, New ToolOffsetListItem With {.Type = "Radius", .Tool = "T1", .Value = 5}})
@@ -265,7 +265,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job19_SettingsAndParameters()
+    Public Sub SettingsAndParameters()
         Dim cnc = NewMachine(client)
         Dim before = Now
         client.SetSettings(cnc, {New SettingListItem With {.Address = "6711", .Value = "15"}})
@@ -278,7 +278,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job20_ProbeValues()
+    Public Sub ProbeValues()
         Dim cnc = NewMachine(client)
         Dim registered = client.GetLastUpdated(cnc)
         Threading.Thread.Sleep(50)
@@ -287,7 +287,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job21_CycleAndIdleBreaks()
+    Public Sub CycleAndIdleBreaks()
         Dim cnc = NewMachine(client)
         Dim cycleStarted = client.GetCycleStarted(cnc)
         Threading.Thread.Sleep(1100)
@@ -304,7 +304,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job22_Timeline()
+    Public Sub Timeline()
         Dim cnc = NewMachine(client)
         Dim before = Now
         client.SetPartId(cnc, "P-22")
@@ -319,7 +319,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job23_PartRejection()
+    Public Sub PartRejection()
         Dim cnc = NewMachine(client)
         client.SetPartId(cnc, "P-23")
         client.SetPartsPerCycle(cnc, 4)
@@ -332,7 +332,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job24_Email()
+    Public Sub Email()
         Dim cnc = NewMachine(client), other = NewMachine(client)
         client.EmailAddManual(cnc, "shift.lead@example.com", "Alarm", "Door open")
         client.EmailAddByProfile(other, 2, "Idle", "No operator")
@@ -345,7 +345,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job25_StatusOverviews()
+    Public Sub StatusOverviews()
         Dim cnc = NewMachine(client)
         client.SetPartId(cnc, "P-25")
         Dim count As Short, records() As MachineStatus = Nothing
@@ -361,7 +361,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job26_MachineDirectoryGroupsMapAndLicence()
+    Public Sub MachineDirectoryGroupsMapAndLicence()
         Dim list = client.GetMachineList()
         Assert.Subset(New HashSet(Of String)(list), New HashSet(Of String)({"Lathe1", "Mill1", "Mill2"}))
         Assert.Equal(list.Length, client.GetMachineCount())
@@ -373,7 +373,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job27_ServerTimeShiftsAndPermittedValues()
+    Public Sub ServerTimeShiftsAndPermittedValues()
         Dim before = Now
         AssertRecent(client.GetServerTime(), before)
         AssertRecent(client.ServerTime(), before)
@@ -387,7 +387,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job28_AsynchronousCalls()
+    Public Sub AsynchronousCalls()
         Dim cnc = NewMachine(client)
         Dim done As New Threading.ManualResetEvent(False)
         Dim setError As Exception = New Exception("not completed")
